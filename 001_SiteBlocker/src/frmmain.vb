@@ -44,7 +44,7 @@ Public Class frmmain
         If DEL = MsgBoxResult.Yes Then
             ' File.Delete raises no error when the file is already gone, so this message shows
             ' either way.
-            System.IO.File.Delete("C:\Windows\system32\drivers\etc\hosts")
+            System.IO.File.Delete("C:\Windows\System32\drivers\etc\hosts")
             MsgBox("Hosts file deleted!", MsgBoxStyle.Information)
             ToolStripStatusLabel2.Text = "Hosts file deleted!"
         End If
