@@ -6,6 +6,7 @@ Public Class Dialogs
     Implements IDisposable
 
     Private ReadOnly answers As New Queue(Of String())
+    Private ReadOnly answered As New HashSet(Of Form)
     Private WithEvents tick As New Timer With {.Interval = 50}
     ''' <summary>What each answered dialog said (its message, or its caption).</summary>
     Public ReadOnly Said As New List(Of String)
@@ -21,14 +22,17 @@ Public Class Dialogs
     Private Sub OnTick(sender As Object, e As EventArgs) Handles tick.Tick
         If answers.Count = 0 Then Return
         For Each f As Form In Application.OpenForms
-            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If Not f.Modal OrElse Not f.Visible OrElse answered.Contains(f) Then Continue For
             Dim want = answers.Peek()
             Dim button = Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = want(0))
             If button Is Nothing Then Continue For
-            If want(1) IsNot Nothing Then Find(Of TextBox)(f, Function(t) True).Text = want(1)
+            If want(1) IsNot Nothing Then TextEntry(f).Text = want(1)
             Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Said.Add(If(text IsNot Nothing, CStr(text.GetValue(f)), f.Text))
             answers.Dequeue()
+            answered.Add(f)
+            ' A dialog component shows the same form again next time: answerable once it has closed.
+            AddHandler f.VisibleChanged, Sub() If Not f.Visible Then answered.Remove(f)
             button.PerformClick()
             Return
         Next
@@ -43,7 +47,30 @@ Public Class Dialogs
         Return Nothing
     End Function
 
+    ''' <summary>Where the answer's text is typed: the last plain text or combo box (a file dialog's
+    ''' file name comes after its file type).</summary>
+    Private Shared Function TextEntry(parent As Control) As Control
+        Dim last As Control = Nothing
+        For Each c As Control In parent.Controls
+            If c.GetType() Is GetType(TextBox) OrElse c.GetType() Is GetType(ComboBox) Then last = c
+            Dim inner = TextEntry(c)
+            If inner IsNot Nothing Then last = inner
+        Next
+        Return last
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         tick.Dispose()
     End Sub
 End Class
+
+Public Module Pumping
+    ''' <summary>Lets the form handle what is queued (a window manager's answer, timer ticks).</summary>
+    Public Sub Pump(Optional milliseconds As Integer = 300)
+        Dim deadline = Now.AddMilliseconds(milliseconds)
+        Do While Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+End Module

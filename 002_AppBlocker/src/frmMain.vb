@@ -212,7 +212,7 @@ nxtPid:
 
         fOpen.Filter = "Executable (*.exe)|*.exe"
         If fOpen.ShowDialog() = DialogResult.OK Then
-            iName = fOpen.FileName
+            iName = Replace(fOpen.FileName, "/", "\")
             iName = Split(iName, "\")(Len(iName) - Len(Replace(iName, "\", "")))
             iName = Strings.Left(iName, Len(iName) - 4)
 
