@@ -118,6 +118,7 @@ Partial Class frm_add_user
         '
         'NameTextBox
         '
+        Me.NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UsersBindingSource, "Name", True))
         Me.NameTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.NameTextBox.Enabled = False
         Me.NameTextBox.Location = New System.Drawing.Point(140, 35)
@@ -127,6 +128,7 @@ Partial Class frm_add_user
         '
         'PasswordTextBox
         '
+        Me.PasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UsersBindingSource, "Password", True))
         Me.PasswordTextBox.Enabled = False
         Me.PasswordTextBox.Location = New System.Drawing.Point(140, 155)
         Me.PasswordTextBox.Name = "PasswordTextBox"
@@ -136,6 +138,7 @@ Partial Class frm_add_user
         '
         'UsernameTextBox
         '
+        Me.UsernameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UsersBindingSource, "Username", True))
         Me.UsernameTextBox.Enabled = False
         Me.UsernameTextBox.Location = New System.Drawing.Point(140, 115)
         Me.UsernameTextBox.Name = "UsernameTextBox"
@@ -144,6 +147,7 @@ Partial Class frm_add_user
         '
         'PositionTextBox
         '
+        Me.PositionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UsersBindingSource, "Position", True))
         Me.PositionTextBox.Enabled = False
         Me.PositionTextBox.Location = New System.Drawing.Point(140, 78)
         Me.PositionTextBox.Name = "PositionTextBox"

@@ -25,6 +25,8 @@ Public Class frm_add_user
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.UsersTableAdapter.Fill(Me.User_dataset.Users)
         Me.UsersBindingNavigator.AddNewItem.PerformClick()
+        ' Mono's BindingSource.AddNew leaves the position on the row it was on; the new row is last.
+        Me.UsersBindingSource.MoveLast()
         Me.NameTextBox.Enabled = True
         Me.PositionTextBox.Enabled = True
         Me.UsernameTextBox.Enabled = True
