@@ -5,10 +5,11 @@ Public Class Form10
     End Sub
 
     ''' <summary>
-    ''' Only builds controls; callers fill public textBox1 and checkBox1.
+    ''' Builds controls and lets OK close the form; callers fill public textBox1 and checkBox1.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        AddHandler button1.Click, Sub() Me.Close()
 
     End Sub
 
