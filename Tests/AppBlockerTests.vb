@@ -41,39 +41,44 @@ Public Class AppBlockerTests
 
     <Fact>
     Public Sub WindowRulesAreAddedOnceAndRemoved()
-        Using New Dialogs("OK", "zqjWindowB", "OK", "   ", "OK", "zqjWindowA", "OK", "zqjWindowB")
+        ' A name that another one begins with is a name of its own.
+        Using New Dialogs("OK", "zqjWindowB", "OK", "   ", "OK", "zqjWindow", "OK", "zqjWindowB")
             For i = 1 To 4
                 form.btnAddWindow.PerformClick()
             Next
         End Using
-        Assert.Equal({"zqjWindowA", "zqjWindowB"}, Items(form.lstWindow))
-        form.lstWindow.SelectedItem = "zqjWindowA"
+        Assert.Equal({"zqjWindow", "zqjWindowB"}, Items(form.lstWindow))
+        form.lstWindow.SelectedItem = "zqjWindow"
         form.btnRemoveWindow.PerformClick()
         Assert.Equal({"zqjWindowB"}, Items(form.lstWindow))
     End Sub
 
     <Fact>
     Public Sub ProcessRulesComeFromTheInputBoxOrAnExeFile()
-        Dim exe = Path.Combine(work, "zqjBrowsed.exe")
+        Dim exe = Path.Combine(work, "zqjTy.exe")
         File.WriteAllText(exe, "")
         Using New Dialogs("OK", "zqjTyped", "OK", "zqjTyped", "Open", exe)
             form.btnAddProcess.PerformClick()
             form.btnAddProcess.PerformClick()
             form.btnAddProcessBrowse.PerformClick()
         End Using
-        Assert.Equal({"zqjBrowsed", "zqjTyped"}, Items(form.lstProcess))
+        Assert.Equal({"zqjTy", "zqjTyped"}, Items(form.lstProcess))
         form.lstProcess.SelectedItem = "zqjTyped"
         form.btnRemoveProcess.PerformClick()
-        Assert.Equal({"zqjBrowsed"}, Items(form.lstProcess))
+        Assert.Equal({"zqjTy"}, Items(form.lstProcess))
     End Sub
 
     <Fact>
     Public Sub EnabledBlockingEndsAMatchingProcessAndLogsIt()
-        ' A copy of sleep under a name that no other process on the machine begins with.
+        ' Copies of sleep under a name that no other process on the machine begins with, and
+        ' under that name less its last letter, which the rule does not name.
         Dim name = "xqjblk" & New Random().Next(100000, 999999)
-        File.Copy("/bin/sleep", Path.Combine(work, name))
-        Process.Start("chmod", "+x " & Path.Combine(work, name)).WaitForExit()
-        Dim child = Process.Start(Path.Combine(work, name), "60")
+        Dim children = {name, name.Remove(name.Length - 1)}.Select(Function(copy)
+                                                                       File.Copy("/bin/sleep", Path.Combine(work, copy))
+                                                                       Process.Start("chmod", "+x " & Path.Combine(work, copy)).WaitForExit()
+                                                                       Return Process.Start(Path.Combine(work, copy), "60")
+                                                                   End Function).ToArray()
+        Dim child = children(0)
         form.lstProcess.Items.Add(name)
         form.chkInterval.SelectedItem = "500"
         Dim deadline = Now.AddSeconds(10)
@@ -82,9 +87,29 @@ Public Class AppBlockerTests
             Threading.Thread.Sleep(20)
         Loop
         Assert.True(child.HasExited)
+        Pump()
+        Assert.False(children(1).HasExited)
+        children(1).Kill()
+        Assert.Equal(1, form.lvwLog.Items.Count)
         Dim logged = form.lvwLog.Items(0)
         Assert.Equal({"Process / EXE name", name}, {logged.Text, logged.SubItems(1).Text})
         Assert.True(Math.Abs((CDate(logged.SubItems(2).Text) - Now).TotalSeconds) < 15)
+        Assert.Matches("^\d+ App Process$", form.lblCount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ProcessesThatEndDuringAScanAreSkipped()
+        Dim children = {Process.Start("sleep", "60"), Process.Start("sleep", "60")}
+        ' The scan lets queued work run before it looks at each process: both end after it has
+        ' listed them.
+        form.BeginInvoke(Sub()
+                             For Each ended In children
+                                 ended.Kill()
+                                 ended.WaitForExit()
+                             Next
+                         End Sub)
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.tmrMain, {EventArgs.Empty})
+        Assert.True(children.All(Function(ended) ended.HasExited))
         Assert.Matches("^\d+ App Process$", form.lblCount.Text)
     End Sub
 
@@ -133,15 +158,22 @@ Public Class AppBlockerTests
         form.TabControl1.SelectedTab = form.TabPage3
         Using d As New Dialogs("OK", "first", "OK", "first", "OK", Nothing,
                                "OK", "bad", "OK", Nothing,
-                               "OK", "first", "OK", "next", "OK", "typo", "OK", Nothing)
+                               "OK", "first", "OK", "next", "OK", "typo", "OK", Nothing,
+                               "OK", "first", "OK", "", "OK", "", "OK", Nothing)
             form.btnPassword.PerformClick()
-            Assert.Equal("first", Registry.LocalMachine.OpenSubKey(PasswordKey).GetValue("abpass"))
+            ' Kept as a salted hash, not as typed.
+            Dim stored = CStr(Registry.LocalMachine.OpenSubKey(PasswordKey).GetValue("abpass"))
+            Assert.DoesNotContain("first", stored)
             form.btnPassword.PerformClick()
             Assert.Contains("Wrong Password", d.Said(4))
             form.btnPassword.PerformClick()
             Assert.Contains("Failed", d.Said(8))
+            Assert.Equal(stored, Registry.LocalMachine.OpenSubKey(PasswordKey).GetValue("abpass"))
+            ' An empty new password takes the password away.
+            form.btnPassword.PerformClick()
+            Assert.Contains("Success", d.Said(12))
         End Using
-        Assert.Equal("first", Registry.LocalMachine.OpenSubKey(PasswordKey).GetValue("abpass"))
+        Assert.Equal("", Registry.LocalMachine.OpenSubKey(PasswordKey).GetValue("abpass"))
     End Sub
 
     <Fact>

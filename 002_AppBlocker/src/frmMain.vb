@@ -39,7 +39,8 @@ Public Class frmMain
                     Exit Function
                 End If
 
-                If password = c Then
+                ' A password set before hashing was stored as typed.
+                If If(c.StartsWith("pbkdf2:"), HashPassword(password, Convert.FromBase64String(Split(c, ":")(1))) = c, password = c) Then
                     Return True
                 Else
                     MsgBox("Wrong Password !", MsgBoxStyle.Critical)
@@ -55,6 +56,12 @@ Public Class frmMain
         End Try
     End Function
 
+    ''' <summary>The stored form of a password: a salted PBKDF2 hash, not the password itself.</summary>
+    Function HashPassword(ByVal password As String, ByVal salt() As Byte) As String
+        Dim key As New Security.Cryptography.Rfc2898DeriveBytes(password, salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+        Return "pbkdf2:" & Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(key.GetBytes(32))
+    End Function
+
     Sub LoadData(ByVal Filename As String)
         Dim RetStr As String
         Dim FFile As Integer
@@ -64,15 +71,18 @@ Public Class frmMain
         FFile = FreeFile()
         FileOpen(FFile, Filename, OpenMode.Input)
 
-        Do While Not EOF(FFile)
-            Input(FFile, RetStr)
-            If InStr(RetStr, "window: ") <> 0 Then
-                lstWindow.Items.Add(Replace(RetStr, "window: ", ""))
-            ElseIf InStr(RetStr, "process: ") <> 0 Then
-                lstProcess.Items.Add(Replace(RetStr, "process: ", ""))
-            End If
-        Loop
-        FileClose(FFile)
+        Try
+            Do While Not EOF(FFile)
+                RetStr = LineInput(FFile)
+                If InStr(RetStr, "window: ") <> 0 Then
+                    lstWindow.Items.Add(Replace(RetStr, "window: ", ""))
+                ElseIf InStr(RetStr, "process: ") <> 0 Then
+                    lstProcess.Items.Add(Replace(RetStr, "process: ", ""))
+                End If
+            Loop
+        Finally
+            FileClose(FFile)
+        End Try
 
     End Sub
 
@@ -162,8 +172,9 @@ Public Class frmMain
 
 
 cPnow:
+            On Error GoTo -1
             On Error GoTo nxtPid
-            i = lstProcess.FindString(p(pId).ProcessName)
+            i = lstProcess.FindStringExact(p(pId).ProcessName)
 
             If i > -1 Then
                 p(pId).Kill()
@@ -174,6 +185,7 @@ cPnow:
             End If
 
 nxtPid:
+            On Error GoTo -1
         Next
 
         lblCount.Text = p.Length & " App Process"
@@ -185,7 +197,7 @@ nxtPid:
         window = InputBox("Please type Window or Form name of Application" & vbCrLf & "Example :" & vbCrLf & "Task Manager" & vbCrLf & "Microsoft Word" & vbCrLf & "Internet Explorer", "Block by Window / Form name")
         window = Trim(window)
         If window <> "" Then
-            If lstWindow.FindString(window) = -1 Then
+            If lstWindow.FindStringExact(window) = -1 Then
                 lstWindow.Items.Add(window)
             End If
         End If
@@ -200,7 +212,7 @@ nxtPid:
         proc = InputBox("Please type Process or EXE name of Application" & vbCrLf & "Example :" & vbCrLf & "For Task Manager, type Taskmgr" & vbCrLf & "For Microsoft Word, type Winword" & vbCrLf & "For Internet Explorer, type Iexplore", "Block by Process / EXE name")
         proc = Trim(proc)
         If proc <> "" Then
-            If lstProcess.FindString(proc) = -1 Then
+            If lstProcess.FindStringExact(proc) = -1 Then
                 lstProcess.Items.Add(proc)
             End If
         End If
@@ -216,7 +228,7 @@ nxtPid:
             iName = Split(iName, "\")(Len(iName) - Len(Replace(iName, "\", "")))
             iName = Strings.Left(iName, Len(iName) - 4)
 
-            If lstProcess.FindString(iName) = -1 Then
+            If lstProcess.FindStringExact(iName) = -1 Then
                 lstProcess.Items.Add(iName)
             End If
 
@@ -325,7 +337,10 @@ nxtPid:
         Str2 = InputBox("Repeat New Password ?")
 
         If Str1 = Str2 Then
-            Reg.RegWrite(pReg, Str1)
+            Dim salt(15) As Byte
+            Security.Cryptography.RandomNumberGenerator.Create().GetBytes(salt)
+            ' An empty password stays empty: no password is asked for.
+            Reg.RegWrite(pReg, If(Str1 = "", "", HashPassword(Str1, salt)))
             MsgBox("Success !", MsgBoxStyle.Information, "Set Password")
         Else
             MsgBox("Failed !", MsgBoxStyle.Critical, "Set Password")
