@@ -47,6 +47,7 @@ Public Class AddressBookTests
             entry.BtnSave.PerformClick()
         End Using
         Assert.True(entry.IsDisposed)
+        Assert.Equal(ConnectionState.Closed, entry.cnn.State)
     End Sub
 
     <Fact>
@@ -127,7 +128,9 @@ Public Class AddressBookTests
             Assert.False(form.Button3.Enabled)
         Next
         Dim stored = StoredUsers().Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r("Name"), r("Position"), r("Username"), r("Password")))
-        Assert.Equal({"Ann|Ann position|ann|Ann secret", "Bob|Bob position|bob|Bob secret"}, stored)
+        ' The password is kept as a salted hash, not as typed.
+        Assert.Equal({"Ann|Ann position|ann|", "Bob|Bob position|bob|"}, stored.Select(Function(r) r.Remove(r.LastIndexOf("|") + 1)))
+        Assert.All(stored, Sub(r) Assert.Matches("\|pbkdf2:[^|:]+:[^|:]+$", r))
     End Sub
 
     <Fact>

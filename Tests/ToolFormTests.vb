@@ -41,12 +41,14 @@ Public Class ToolFormTests
         form.Show()
         Pump(100)
         Assert.Equal(folders, Rows(form.grdShowHidden))
+        ' Sorted by the folder column, the grid's rows are d, c, b, a: its rows 1 and 3 are c and a.
+        form.grdShowHidden.Sort(form.grdShowHidden.Columns(0), ComponentModel.ListSortDirection.Descending)
         Dim clickCell = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each row In {1, 3}
             clickCell.Invoke(form.grdShowHidden, {New DataGridViewCellEventArgs(1, row)})
         Next
         form.unhide.PerformClick()
-        Assert.Equal({folders(0), folders(2)}, Rows(form.grdShowHidden))
+        Assert.Equal({folders(3), folders(1)}, Rows(form.grdShowHidden))
     End Sub
 
     <Fact>
@@ -177,6 +179,42 @@ Public Class ToolFormTests
         Using saved = Image.FromFile(jpeg)
             Assert.Equal(New Size(30, 20), saved.Size)
         End Using
+
+        ' A file with fewer pixel lines than the picture has pixels fills the first ones only.
+        File.WriteAllLines(endFile, {"2", "2", "0.49773", "0.49773", "0.49773", "0.49773"})
+        Using New Dialogs("Open", endFile, "Yes", Nothing, "No")
+            form.Buttonconverttoimage.PerformClick()
+        End Using
+        rebuilt = Pixels(form.PictureBox1.Image)
+        Assert.Equal({-1, -1, -1, -1, 0}, rebuilt.Take(5))
+    End Sub
+
+    <Fact>
+    Public Sub RefusingToEndTheProgramDuringARebuildAsksOnce()
+        Dim endFile = Path.Combine(work, "white.end")
+        File.WriteAllLines(endFile, {"30", "20"}.Concat(Enumerable.Repeat("0.49773", 48400)))
+        Dim form As New Form13
+        form.Show()
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    If form.ButtonStop.Enabled Then
+                                        closer.Stop()
+                                        form.Close()
+                                    End If
+                                End Sub
+        closer.Start()
+        Using d As New Dialogs("Open", endFile, "Yes", Nothing, "Yes", Nothing, "No", Nothing, "No", Nothing, "No")
+            ' A prompt asked again for each pixel would keep the test waiting: once refused, the
+            ' flag that asks it is taken down here too, and the test fails on what was said.
+            Dim clicked = GetType(Form13).GetField("clicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim watcher As New Timer With {.Interval = 10}
+            AddHandler watcher.Tick, Sub() If d.Said.Count >= 5 Then clicked.SetValue(form, False)
+            watcher.Start()
+            form.Buttonconverttoimage.PerformClick()
+            watcher.Dispose()
+            Assert.Contains("close the program", d.Said(3))
+            Assert.Contains("Done Converting", d.Said(4))
+        End Using
     End Sub
 
     <Fact>
@@ -187,16 +225,19 @@ Public Class ToolFormTests
         LoadPicture(form)
         Dim stopper As New Timer With {.Interval = 100}
         AddHandler stopper.Tick, Sub()
-                                     If form.ButtonStop.Enabled Then
+                                     If form.ButtonStop.Enabled AndAlso form.ProgressBar1.Value > 0 Then
                                          stopper.Stop()
                                          form.ButtonStop.PerformClick()
                                      End If
                                  End Sub
-        stopper.Start()
-        Using d As New Dialogs("Save", endFile, "Yes")
-            form.ButtonConverttotext.PerformClick()
-            Assert.Contains("quit", d.Said(1))
-        End Using
+        ' Stopped twice: the second run samples the same picture again.
+        For Each run In {1, 2}
+            stopper.Start()
+            Using d As New Dialogs("Save", endFile, "Yes")
+                form.ButtonConverttotext.PerformClick()
+                Assert.Contains("quit", d.Said(1))
+            End Using
+        Next
         Assert.False(File.Exists(endFile))
         Assert.True(form.ButtonConverttotext.Enabled)
         Assert.False(form.ButtonStop.Enabled)

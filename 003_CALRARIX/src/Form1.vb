@@ -37,7 +37,7 @@ Public Class Form1
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             FolderToHide = FolderBrowserDialog1.SelectedPath.TrimEnd()
             Dim di As New DirectoryInfo(FolderToHide)
-            di.Attributes = FileAttributes.Hidden
+            di.Attributes = di.Attributes Or FileAttributes.Hidden
             AddToTable()
         End If
     End Sub
@@ -108,12 +108,14 @@ Public Class Form1
     End Sub
 
     Private Sub grdShowHidden_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdShowHidden.CellContentClick
-        ' Column 1 is the Unhide flag; the bound table value is flipped directly.
+        ' Column 1 is the Unhide flag; the value in the table row behind the clicked grid row is
+        ' flipped directly (the grid may be sorted).
         If e.ColumnIndex = 1 Then
-            If HiddenTable.Rows.Item(e.RowIndex)(1) = True Then
-                HiddenTable.Rows.Item(e.RowIndex)(1) = False
+            Dim row As DataRow = CType(grdShowHidden.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+            If row(1) = True Then
+                row(1) = False
             Else
-                HiddenTable.Rows.Item(e.RowIndex)(1) = True
+                row(1) = True
             End If
         End If
     End Sub

@@ -48,10 +48,10 @@ Public Class Form13
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Thread.AllocateDataSlot()
         sec += 1
-        If sec = 59 Then
+        If sec = 60 Then
             min += 1
             sec = 0
-            If min = 59 Then
+            If min = 60 Then
                 hour += 1
                 min = 0
                 If hour = 24 Then
@@ -117,6 +117,8 @@ Public Class Form13
                         If clicked = True Then
                             If MessageBox.Show("You want to close the program?", "Info", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                                 End
+                            Else
+                                clicked = False
                             End If
                         End If
                         If stoped = True Then
@@ -145,7 +147,7 @@ Public Class Form13
                                 stoped = False
                             End If
                         End If
-                        If ProgressBar1.Value <= ProgressBar1.Maximum Then
+                        If ProgressBar1.Value < ProgressBar1.Maximum Then
                             ' The progress value doubles as the pixel index. After it is raised to
                             ' n, list item n - 1 is read, so the nth pixel visited takes the nth
                             ' colour line.
@@ -271,7 +273,6 @@ Public Class Form13
                                 stoped = False
                                 colo = Nothing
                                 Me.ProgressBar1.Value = 0
-                                bmp3.Dispose()
                                 wid = 0
                                 hght = 0
                                 PictureBox1.SizeMode = PictureBoxSizeMode.CenterImage
@@ -351,6 +352,8 @@ Public Class Form13
                 ' the copy the text conversion samples.
                 bmp3 = New Bitmap(pi2convert.Image, 220, 220)
                 bmp2 = New Bitmap(pi2convert.Image, 220, 220)
+                pic.Image.Dispose()
+                pi2convert.Image.Dispose()
                 PictureBox1.Image = bmp2
                 bmp = New Bitmap(PictureBox1.Image)
                 LabelWidth.Text = "Width:" & bmp2.Width.ToString

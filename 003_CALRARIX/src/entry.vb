@@ -20,7 +20,9 @@ Public Class Entry
             .FileName = Nothing
         End With
         If OfdImage.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim shown As Image = MyImage.Image
             MyImage.Image = Image.FromFile(OfdImage.FileName)
+            shown?.Dispose()
             MyImage.Tag = OfdImage.FileName
         Else
             ' On cancel, Tag is cleared but the previously shown image stays in MyImage.
@@ -44,8 +46,8 @@ Public Class Entry
                 MsgBox("select gender")
                 Exit Sub
             End If
-            ' Open is called here without a state check, so the connection must be closed when
-            ' Save is pressed.
+            ' Open is called here without a state check: each save closes the connection when it
+            ' ends, whether it stores the record or not.
             cnn.Open()
             cmd = New OleDbCommand
             cmd.Connection = cnn
@@ -70,21 +72,28 @@ Public Class Entry
                 .AddWithValue("@Dob", DOB.Text)
                 .AddWithValue("@Gender", gender)
                 ' The picture is always re-encoded as JPEG, whatever format was loaded. If this
-                ' fails, the message is shown and bytimage keeps whatever it held before.
+                ' fails (no picture chosen), the message is shown and nothing is saved.
                 Try
                     Dim ms As New MemoryStream
                     Dim bmpimage As New Bitmap(MyImage.Image)
                     bmpimage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                     bytimage = ms.ToArray()
                     ms.Close()
+                    bmpimage.Dispose()
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    cnn.Close()
+                    Exit Sub
                 End Try
                 .AddWithValue("@myimage", bytimage)
 
             End With
-            cmd.ExecuteNonQuery()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                cnn.Close()
+            End Try
             MsgBox("New Record Added")
         Else
             If RbMale.Checked = True Then
@@ -129,15 +138,22 @@ Public Class Entry
                     bmpimage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                     bytimage = ms.ToArray()
                     ms.Close()
+                    bmpimage.Dispose()
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    cnn.Close()
+                    Exit Sub
                 End Try
                 .AddWithValue("@myimage", bytimage)
 
             End With
 
-            cmdUpdate.ExecuteNonQuery()
+            Try
+                cmdUpdate.ExecuteNonQuery()
+            Finally
+                cnn.Close()
+            End Try
             MsgBox("Record Updated")
         End If
         ' The list is refreshed before the form closes so the grid shows the new or changed

@@ -3,9 +3,22 @@ Public Class frm_add_user
     Private Sub UsersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersBindingNavigatorSaveItem.Click
         Me.Validate()
         Me.UsersBindingSource.EndEdit()
+        HashNewPasswords()
         Me.TableAdapterManager.UpdateAll(Me.User_dataset)
 
 
+    End Sub
+
+    ''' <summary>Puts a salted PBKDF2 hash in place of each password typed since the last save.</summary>
+    Private Sub HashNewPasswords()
+        For Each row As DataRow In Me.User_dataset.Users.Rows
+            If row.RowState = DataRowState.Added OrElse (row.RowState = DataRowState.Modified AndAlso row("Password", DataRowVersion.Original) & "" <> row("Password") & "") Then
+                Dim salt(15) As Byte
+                Security.Cryptography.RandomNumberGenerator.Create().GetBytes(salt)
+                Dim key As New Security.Cryptography.Rfc2898DeriveBytes(CStr(row("Password") & ""), salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+                row("Password") = "pbkdf2:" & Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(key.GetBytes(32))
+            End If
+        Next
     End Sub
 
     Private Sub frm_add_user_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -39,6 +52,7 @@ Public Class frm_add_user
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Validate()
         Me.UsersBindingSource.EndEdit()
+        HashNewPasswords()
         Me.TableAdapterManager.UpdateAll(Me.User_dataset)
         MessageBox.Show("Data Saved")
         Me.NameTextBox.Enabled = False
