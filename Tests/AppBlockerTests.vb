@@ -80,7 +80,7 @@ Public Class AppBlockerTests
                                                                    End Function).ToArray()
         Dim child = children(0)
         form.lstProcess.Items.Add(name)
-        form.chkInterval.SelectedItem = "500"
+        form.cboInterval.SelectedItem = "500"
         Dim deadline = Now.AddSeconds(10)
         Do Until child.HasExited OrElse Now > deadline
             Application.DoEvents()
@@ -136,10 +136,10 @@ Public Class AppBlockerTests
 
     <Fact>
     Public Sub ScanIntervalSetsTheTimerAndIsKeptAcrossRuns()
-        form.chkInterval.SelectedItem = "1500"
+        form.cboInterval.SelectedItem = "1500"
         Assert.Equal(1500, form.tmrMain.Interval)
         Restart()
-        Assert.Equal("1500", form.chkInterval.Text)
+        Assert.Equal("1500", form.cboInterval.Text)
         Assert.Equal(1500, form.tmrMain.Interval)
     End Sub
 

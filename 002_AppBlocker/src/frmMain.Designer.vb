@@ -40,7 +40,7 @@ Partial Class frmMain
     Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader
     Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader
     Me.TabPage3 = New System.Windows.Forms.TabPage
-    Me.chkInterval = New System.Windows.Forms.ComboBox
+    Me.cboInterval = New System.Windows.Forms.ComboBox
     Me.Label1 = New System.Windows.Forms.Label
     Me.btnPassword = New System.Windows.Forms.Button
     Me.btnExport = New System.Windows.Forms.Button
@@ -243,7 +243,7 @@ Partial Class frmMain
     '
     'TabPage3
     '
-    Me.TabPage3.Controls.Add(Me.chkInterval)
+    Me.TabPage3.Controls.Add(Me.cboInterval)
     Me.TabPage3.Controls.Add(Me.Label1)
     Me.TabPage3.Controls.Add(Me.btnPassword)
     Me.TabPage3.Controls.Add(Me.btnExport)
@@ -258,15 +258,15 @@ Partial Class frmMain
     Me.TabPage3.Text = "Options"
     Me.TabPage3.UseVisualStyleBackColor = True
     '
-    'chkInterval
+    'cboInterval
     '
-    Me.chkInterval.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-    Me.chkInterval.FormattingEnabled = True
-    Me.chkInterval.Items.AddRange(New Object() {"500", "600", "700", "800", "900", "1000", "1500", "2000"})
-    Me.chkInterval.Location = New System.Drawing.Point(184, 18)
-    Me.chkInterval.Name = "chkInterval"
-    Me.chkInterval.Size = New System.Drawing.Size(58, 21)
-    Me.chkInterval.TabIndex = 1
+    Me.cboInterval.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+    Me.cboInterval.FormattingEnabled = True
+    Me.cboInterval.Items.AddRange(New Object() {"500", "600", "700", "800", "900", "1000", "1500", "2000"})
+    Me.cboInterval.Location = New System.Drawing.Point(184, 18)
+    Me.cboInterval.Name = "cboInterval"
+    Me.cboInterval.Size = New System.Drawing.Size(58, 21)
+    Me.cboInterval.TabIndex = 1
     '
     'Label1
     '
@@ -418,7 +418,7 @@ Partial Class frmMain
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents lblCount As System.Windows.Forms.Label
     Friend WithEvents btnAddProcessBrowse As System.Windows.Forms.Button
-    Friend WithEvents chkInterval As System.Windows.Forms.ComboBox
+    Friend WithEvents cboInterval As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
 End Class

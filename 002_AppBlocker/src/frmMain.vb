@@ -112,7 +112,7 @@ Public Class frmMain
         Call SaveData(cData)
         File.SetAttributes(cData, FileAttributes.Hidden)
 
-        SaveSetting("AppBlocker", "Main", "Interval", chkInterval.SelectedIndex)
+        SaveSetting("AppBlocker", "Main", "Interval", cboInterval.SelectedIndex)
 
     End Sub
 
@@ -120,7 +120,7 @@ Public Class frmMain
 
         notMain.Icon = Me.Icon
 
-        chkInterval.SelectedIndex = GetSetting("AppBlocker", "Main", "Interval", 2)
+        cboInterval.SelectedIndex = GetSetting("AppBlocker", "Main", "Interval", 2)
 
         chkStartup.Checked = AtStartup()
 
@@ -288,8 +288,8 @@ nxtPid:
         mnuShow_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub chkInterval_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkInterval.SelectedIndexChanged
-        tmrMain.Interval = chkInterval.Text
+    Private Sub cboInterval_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInterval.SelectedIndexChanged
+        tmrMain.Interval = cboInterval.Text
     End Sub
 
     Private Sub chkStartup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStartup.CheckedChanged
