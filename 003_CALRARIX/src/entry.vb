@@ -7,7 +7,7 @@ Public Class Entry
     ''' |DataDirectory| is resolved at run time to the application's data directory.
     ''' </summary>
     Public cnn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\AddressBook.mdb")
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Entry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub
@@ -30,7 +30,7 @@ Public Class Entry
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         Dim cmd As OleDbCommand
         Dim cmdUpdate As OleDbCommand
         ' The button caption picks the mode. Only the exact text "Save" inserts, and any other
