@@ -1,7 +1,7 @@
 Public Class Form3
     'begin desktop
     Dim Hdesk As Long
-    Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal sproc As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal ntitle As String) As Integer
+    Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpWindowName As String) As Integer
     Declare Function EnableWindow Lib "user32" _
         (ByVal hwnd As Integer, _
         ByVal nOption As Integer) As Integer
@@ -21,7 +21,7 @@ Public Class Form3
     'end desktop
     'begin start
     Dim TaskbarWnd As Long, StartWnd As Long
-    Declare Function FindWindowEx Lib "user32" Alias "FindWindowExA" (ByVal hwnd As Integer, ByVal nclass As Integer, ByVal spz1 As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal spz2 As String) As Integer
+    Declare Function FindWindowEx Lib "user32" Alias "FindWindowExA" (ByVal hwnd As Integer, ByVal hWndChildAfter As Integer, ByVal lpszClass As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpszWindow As String) As Integer
     Private Sub LockStartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockStartButton.Click
         TaskbarWnd = FindWindow("shell_traywnd", vbNullString)
         ' With 0 as the child-after handle, FindWindowEx returns the taskbar's first "button"
