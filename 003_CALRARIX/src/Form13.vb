@@ -234,9 +234,9 @@ Public Class Form13
                     ' IOException the controls are restored and the partial file is removed.
                     File.AppendAllText(Sfd.FileName, DefaultImageWidth & vbCrLf & DefaultImageHeight & vbCrLf)
                 Catch ex As IOException
-                    MessageBox.Show(ex.Message.ToString, "Error")
+                    MessageBox.Show(ex.Message, "Error")
                     ' Shows the error text in the title bar, cut at its first period.
-                    Me.Text = ex.Message.ToString.Remove(ex.Message.IndexOf("."), ex.Message.Length - ex.Message.IndexOf("."))
+                    Me.Text = ex.Message.Remove(ex.Message.IndexOf("."), ex.Message.Length - ex.Message.IndexOf("."))
                     Me.Buttonconverttoimage.Enabled = True
                     Me.ProgressBar1.Value = 0
                     File.Delete(Sfd.FileName)
