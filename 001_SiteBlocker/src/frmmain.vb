@@ -20,7 +20,7 @@ Public Class frmmain
         If System.IO.File.Exists(HFILE) = False Then
             ' PlainText keeps RTF markup out of the file. The colours set from the Format menu
             ' belong to the control and are not written.
-            RichTextBox1.SaveFile("C:\Windows\System32\drivers\etc\hosts", RichTextBoxStreamType.PlainText)
+            RichTextBox1.SaveFile(HFILE, RichTextBoxStreamType.PlainText)
             MsgBox("Hosts file saved succesfully!", MsgBoxStyle.Information, "Site Blocker")
             ToolStripStatusLabel2.Text = "Hosts file saved succesfully!"
         ElseIf System.IO.File.Exists(HFILE) = True Then
@@ -72,7 +72,7 @@ Public Class frmmain
             MsgBox("Hosts file could not be found, save a new hosts file first.", MsgBoxStyle.Exclamation, "Site Blocker")
         ElseIf System.IO.File.Exists(HFILE) = True Then
             ' PlainText loads the file's lines as they are rather than parsing them as RTF.
-            RichTextBox1.LoadFile("C:\Windows\System32\drivers\etc\hosts", RichTextBoxStreamType.PlainText)
+            RichTextBox1.LoadFile(HFILE, RichTextBoxStreamType.PlainText)
         End If
     End Sub
 
